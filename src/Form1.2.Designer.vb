@@ -1,0 +1,56 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents HAFTAICI_BT As System.Windows.Forms.Button
+    Friend WithEvents SAAT_TEXT As System.Windows.Forms.TextBox
+    Friend WithEvents TARIH_TEXT As System.Windows.Forms.TextBox
+    Friend WithEvents GUN_TEXT As System.Windows.Forms.TextBox
+    Friend WithEvents PAZAR_BT As System.Windows.Forms.Button
+    Friend WithEvents CUMARTESI_BT As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents GONDER_BUTON As System.Windows.Forms.Button
+    Friend WithEvents COM As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents CUMA_BT As System.Windows.Forms.Button
+    Private WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents COMPORT As System.Windows.Forms.ComboBox
+    Friend WithEvents HICI_ZIL_ADET As System.Windows.Forms.ComboBox
+    Friend WithEvents CUMA_ZIL_ADET As System.Windows.Forms.ComboBox
+    Friend WithEvents CMRTS_ZIL_ADET As System.Windows.Forms.ComboBox
+    Friend WithEvents PAZAR_ZIL_ADET As System.Windows.Forms.ComboBox
+    Friend WithEvents YUKLENIYOR As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TextB1 As System.Windows.Forms.TextBox
+    Friend WithEvents But1 As System.Windows.Forms.Button
+    Friend WithEvents But7 As System.Windows.Forms.Button
+    Friend WithEvents TextB7 As System.Windows.Forms.TextBox
+    Friend WithEvents But13 As System.Windows.Forms.Button
+    Friend WithEvents TextB13 As System.Windows.Forms.TextBox
+    Friend WithEvents But14 As System.Windows.Forms.Button
+    Friend WithEvents TextB14 As System.Windows.Forms.TextBox
+    Friend WithEvents But8 As System.Windows.Forms.Button
+    Friend WithEvents TextB8 As System.Windows.Forms.TextBox
+    Friend WithEvents But2 As System.Windows.Forms.Button
+    Friend WithEvents TextB2 As System.Windows.Forms.TextBox
+    Friend WithEvents But15 As System.Windows.Forms.Button
+    Friend WithEvents TextB15 As System.Windows.Forms.TextBox
+    Friend WithEvents But9 As System.Windows.Forms.Button
+    Friend WithEvents TextB9 As System.Windows.Forms.TextBox
+    Friend WithEvents But3 As System.Windows.Forms.Button
+    Friend WithEvents TextB3 As System.Windows.Forms.TextBox
+    Friend WithEvents But16 As System.Windows.Forms.Button
+    Friend WithEvents TextB16 As System.Windows.Forms.TextBox
+    Friend WithEvents But10 As System.Windows.Forms.Button
+    Friend WithEvents TextB10 As System.Windows.Forms.TextBox
+    Friend WithEvents But4 As System.Windows.Forms.Button
+    Friend WithEvents TextB4 As System.Windows.Forms.TextBox
+    Friend WithEvents But17 As System.Windows.Forms.Button
+    Friend WithEvents TextB17 As System.Windows.Forms.TextBox
+    Friend WithEvents But11 As System.Windows.Forms.Button
+    Friend WithEvents TextB11 As System.Windows.Forms.TextBox
+    Friend WithEvents But5 As System.Windows.Forms.Button
+    Friend WithEvents TextB5 As System.Windows.Forms.TextBox
+End Class
