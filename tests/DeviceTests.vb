@@ -1,0 +1,95 @@
+' Run inside stubs/line.sh: Form1 talks to the device stand-in on the line's end at /dev/ttyS0.
+' The erased-memory read has to come before any upload, so the tests run by name.
+<TestCaseOrderer("ANONS_SISTEMI.Tests.ByName", "ANONSSISTEMI.Tests")>
+Public Class DeviceTests
+
+    ' The device's lines that begin with start, from the newest back.
+    Private Shared Function DeviceSaid(start As String) As String()
+        Return File.ReadAllLines(Environment.GetEnvironmentVariable("DEVICE_LOG")).Where(Function(line) line.StartsWith(start)).Reverse().ToArray()
+    End Function
+
+    Private Shared Sub Line(signal As String)
+        Process.Start("kill", signal & " " & Environment.GetEnvironmentVariable("LINE_PID")).WaitForExit()
+    End Sub
+
+    <Fact>
+    Public Sub A_read_of_erased_memory_says_so_and_keeps_the_grids()
+        Using form = Shown()
+            Dim before = Enumerable.Range(0, 4).Select(Function(day) Grid(form, day)).ToArray()
+            Assert.Equal("UYARI", ClickThroughMessage(form.Button2))
+            Assert.Equal(before, Enumerable.Range(0, 4).Select(Function(day) Grid(form, day)).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub No_answer_on_a_cut_line_says_no_connection()
+        ' Unlike a real port, a pseudo-terminal keeps the replies that an earlier upload left unread.
+        Using port As New IO.Ports.SerialPort("/dev/ttyS0")
+            port.Open()
+            port.DiscardInBuffer()
+        End Using
+        Using form = Shown()
+            Line("-STOP")
+            Try
+                Assert.Equal("BAGLANTI HATA", ClickThroughMessage(form.But1))
+            Finally
+                Line("-CONT")
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Numbered_button_plays_its_announcement()
+        Using form = Shown()
+            form.But27.PerformClick()
+            Dim until As Date = Now.AddSeconds(5)
+            Do Until DeviceSaid("announcement").FirstOrDefault() = "announcement 27 played" Or Now > until
+                Threading.Thread.Sleep(100)
+            Loop
+            Assert.Equal("announcement 27 played", DeviceSaid("announcement").FirstOrDefault())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Read_fills_the_grids_with_what_the_device_holds()
+        Using form = Shown()
+            Assert.Equal(" YUKLEME ", ClickThroughMessage(form.GONDER_BUTON))
+            Dim uploaded = Enumerable.Range(0, 4).Select(Function(day) Grid(form, day)).ToArray()
+            For day = 0 To 3
+                Times(form, day)(1).Text = "21:21"
+                Indexes(form, day)(32).SelectedIndex = 21
+                Count(form, day).SelectedIndex = 21
+            Next
+
+            Assert.Equal(" OKUMA ", ClickThroughMessage(form.Button2))
+            Assert.Equal(uploaded, Enumerable.Range(0, 4).Select(Function(day) Grid(form, day)).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Upload_leaves_the_grids_and_the_clock_in_the_device()
+        Dim saved = SavedData()
+        Try
+            Using form = Shown()
+                form.CMRTS_SAAT_MTB(1).Text = "07:45"
+                form.CMRTS_ANONS(1).SelectedIndex = 5
+                form.CMRTS_ZIL_ADET.SelectedIndex = 1
+                form.PAZAR_SAAT_MTB(32).Text = "23:59"
+                form.PAZAR_ANONS(32).SelectedIndex = 33
+                form.PAZAR_ZIL_ADET.SelectedIndex = 32
+
+                Assert.Equal(" YUKLEME ", ClickThroughMessage(form.GONDER_BUTON))
+
+                Dim names() As String = {"weekday", "Friday", "Saturday", "Sunday"}
+                For day = 0 To 3
+                    Assert.Equal(names(day) & " schedule stored: " & Grid(form, day), DeviceSaid(names(day) & " schedule stored").First())
+                Next
+                Dim clock As Date = Date.ParseExact(DeviceSaid("clock set: ").First().Substring(11, 19), "yyyy-MM-dd HH:mm:ss", Nothing)
+                Assert.InRange((Now - clock).TotalSeconds, 0, 30)
+                Assert.EndsWith("day of week " & CInt(clock.DayOfWeek), DeviceSaid("clock set: ").First())
+            End Using
+        Finally
+            Restore(saved)
+        End Try
+    End Sub
+End Class
