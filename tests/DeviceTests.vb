@@ -15,9 +15,9 @@ Public Class DeviceTests
     <Fact>
     Public Sub A_read_of_erased_memory_says_so_and_keeps_the_grids()
         Using form = Shown()
-            Dim before = Enumerable.Range(0, 4).Select(Function(day) Grid(form, day)).ToArray()
+            Dim before = Grids(form)
             Assert.Equal("UYARI", ClickThroughMessage(form.Button2))
-            Assert.Equal(before, Enumerable.Range(0, 4).Select(Function(day) Grid(form, day)).ToArray())
+            Assert.Equal(before, Grids(form))
         End Using
     End Sub
 
@@ -54,7 +54,7 @@ Public Class DeviceTests
     Public Sub Read_fills_the_grids_with_what_the_device_holds()
         Using form = Shown()
             Assert.Equal(" YUKLEME ", ClickThroughMessage(form.GONDER_BUTON))
-            Dim uploaded = Enumerable.Range(0, 4).Select(Function(day) Grid(form, day)).ToArray()
+            Dim uploaded = Grids(form)
             For day = 0 To 3
                 Times(form, day)(1).Text = "21:21"
                 Indexes(form, day)(32).SelectedIndex = 21
@@ -62,7 +62,7 @@ Public Class DeviceTests
             Next
 
             Assert.Equal(" OKUMA ", ClickThroughMessage(form.Button2))
-            Assert.Equal(uploaded, Enumerable.Range(0, 4).Select(Function(day) Grid(form, day)).ToArray())
+            Assert.Equal(uploaded, Grids(form))
         End Using
     End Sub
 

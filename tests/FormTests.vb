@@ -19,7 +19,6 @@ Public Class FormTests
         Dim saved = SavedData()
         Try
             Using form = Shown()
-                Dim buttons() As Button = {form.HAFTAICI_BT, form.CUMA_BT, form.CUMARTESI_BT, form.PAZAR_BT}
                 Dim panels() As GroupBox = {form.HICI_GROUPBOX, form.CUMA_GROUPBOX, form.CMRTS_GROUPBOX, form.PAZAR_GROUPBOX}
                 For chosen = 3 To 0 Step -1
                     For day = 0 To 3
@@ -28,7 +27,7 @@ Public Class FormTests
                     Next
                     form.TextB34.Text = "ANONS " & chosen
 
-                    buttons(chosen).PerformClick()
+                    DayButton(form, chosen).PerformClick()
 
                     For day = 0 To 3
                         Assert.Equal(day = chosen, panels(day).Visible)
@@ -52,11 +51,10 @@ Public Class FormTests
         Dim saved = SavedData()
         Try
             Using form = Shown()
-                Dim buttons() As Button = {form.HAFTAICI_BT, form.CUMA_BT, form.CUMARTESI_BT, form.PAZAR_BT}
                 Dim headers()() As Label = {form.H_SAAT, form.C_SAAT, form.CT_SAAT, form.P_SAAT}
                 Dim banners() As Label = {Nothing, Nothing, form.CT_TATIL, form.P_TATIL}
                 For day = 0 To 3
-                    buttons(day).PerformClick()
+                    DayButton(form, day).PerformClick()
                     For Each rings In {17, 0, 32}
                         Count(form, day).SelectedIndex = rings
                         For row = 1 To 32

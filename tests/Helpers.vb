@@ -24,6 +24,14 @@ Module Helpers
         Return {form.HICI_ZIL_ADET, form.CUMA_ZIL_ADET, form.CMRTS_ZIL_ADET, form.PAZAR_ZIL_ADET}(day)
     End Function
 
+    Function DayButton(form As ANONS_SISTEMI.Form1, day As Integer) As Button
+        Return {form.HAFTAICI_BT, form.CUMA_BT, form.CUMARTESI_BT, form.PAZAR_BT}(day)
+    End Function
+
+    Function Grids(form As ANONS_SISTEMI.Form1) As String()
+        Return Enumerable.Range(0, 4).Select(Function(day) Grid(form, day)).ToArray()
+    End Function
+
     ' A day as "N rings, hh:mm/ii ..." for its 32 rows, the device stand-in's words, from the boxes.
     Function Grid(form As ANONS_SISTEMI.Form1, day As Integer) As String
         Dim text As String = Count(form, day).SelectedIndex & " rings,"
