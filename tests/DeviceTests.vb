@@ -84,9 +84,10 @@ Public Class DeviceTests
                 For day = 0 To 3
                     Assert.Equal(names(day) & " schedule stored: " & Grid(form, day), DeviceSaid(names(day) & " schedule stored").First())
                 Next
-                Dim clock As Date = Date.ParseExact(DeviceSaid("clock set: ").First().Substring(11, 19), "yyyy-MM-dd HH:mm:ss", Nothing)
+                Dim clockSet As String = DeviceSaid("clock set: ").First()
+                Dim clock As Date = Date.ParseExact(clockSet.Substring(11, 19), "yyyy-MM-dd HH:mm:ss", Nothing)
                 Assert.InRange((Now - clock).TotalSeconds, 0, 30)
-                Assert.EndsWith("day of week " & CInt(clock.DayOfWeek), DeviceSaid("clock set: ").First())
+                Assert.EndsWith("day of week " & CInt(clock.DayOfWeek), clockSet)
             End Using
         Finally
             Restore(saved)
