@@ -430,11 +430,13 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Refills the port list on each call. An exception from GetPortNames is swallowed and leaves
-    ''' the count at 0, giving the same message as having no ports.
+    ''' Refills the port list on each call and keeps a chosen port that is still listed. An exception
+    ''' from GetPortNames is swallowed and leaves the count at 0, giving the same message as having no
+    ''' ports.
     ''' </summary>
     Private Sub COMPORT_AYARLA()
 
+        Dim SECILI As String = COMPORT.Text
         COMPORT.Items.Clear()
 
         Dim LENGT As String
@@ -455,9 +457,9 @@ Partial Public Class Form1
             MsgBox("   COMPORT BULUNAMADI  " & vbNewLine & vbNewLine & "      TEKNIK DESTEK ICIN:" & vbNewLine & vbNewLine & "           0000 555 00 00", , "Comport Hata")
         End If
 
-        ' Picks the last port in the list, index SAYI - 1. With more than five ports nothing is
-        ' selected, the text stays empty and the send handler returns at the empty check without a
-        ' message.
+        ' Picks the last port in the list, index SAYI - 1, unless a listed port was chosen. With more
+        ' than five ports and none chosen nothing is selected, the text stays empty and the send
+        ' handler returns at the empty check without a message.
         If SAYI = 1 Then
             COMPORT.SelectedIndex = 0
         ElseIf SAYI = 2 Then
@@ -469,6 +471,7 @@ Partial Public Class Form1
         ElseIf SAYI = 5 Then
             COMPORT.SelectedIndex = 4
         End If
+        If COMPORT.Items.Contains(SECILI) Then COMPORT.SelectedItem = SECILI
 
     End Sub
 
@@ -521,15 +524,15 @@ Partial Public Class Form1
         CUMARTESI_MASKEDTEXTBOXTAKI_VERILERI_DEGISKENLERE_AKTAR()
         PAZAR_MASKEDTEXTBOXTAKI_VERILERI_DEGISKENLERE_AKTAR()
 
-        ' Runs on every click, so the port list is rebuilt and the selection goes back to the last
-        ' listed port before each upload.
+        ' Runs on every click, so the port list is rebuilt before each upload; a chosen port that is
+        ' still listed stays chosen.
         COMPORT_AYARLA()
 
 
         Dim STATE As Integer
         Dim SER As Integer
 
-        ' Empty when no port was found, or more than five were listed.
+        ' Empty when no port was found, or more than five were listed and none was chosen.
         If COMPORT.Text = "" Then
 
             Exit Sub

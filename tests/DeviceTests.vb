@@ -12,6 +12,13 @@ Public Class DeviceTests
         Process.Start("kill", signal & " " & Environment.GetEnvironmentVariable("LINE_PID")).WaitForExit()
     End Sub
 
+    ' Lists a second port, /dev/ttyUSB9, before the line's /dev/ttyS0, leading to target, and types
+    ' its name into the form's port box as a user would; the caller deletes it.
+    Private Shared Sub ChoosePort(form As ANONS_SISTEMI.Form1, target As String)
+        Process.Start("ln", "-sfn " & target & " /dev/ttyUSB9").WaitForExit()
+        form.COMPORT.Text = "/dev/ttyUSB9"
+    End Sub
+
     <Fact>
     Public Sub A_read_of_erased_memory_says_so_and_keeps_the_grids()
         Using form = Shown()
@@ -77,8 +84,10 @@ Public Class DeviceTests
                 form.PAZAR_SAAT_MTB(32).Text = "23:59"
                 form.PAZAR_ANONS(32).SelectedIndex = 33
                 form.PAZAR_ZIL_ADET.SelectedIndex = 32
+                ChoosePort(form, "/dev/ttyS0")
 
                 Assert.Equal(" YUKLEME ", ClickThroughMessage(form.GONDER_BUTON))
+                Assert.Equal("/dev/ttyUSB9", form.COMPORT.Text)
 
                 Dim names() As String = {"weekday", "Friday", "Saturday", "Sunday"}
                 For day = 0 To 3
@@ -91,6 +100,7 @@ Public Class DeviceTests
             End Using
         Finally
             Restore(saved)
+            File.Delete("/dev/ttyUSB9")
         End Try
     End Sub
 End Class
