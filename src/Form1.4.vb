@@ -211,23 +211,23 @@ Partial Public Class Form1
         If COMPORT.Text = "" Then
             Exit Sub
         Else
-            SerialPort1.PortName = COMPORT.Text
-            SerialPort1.ReadTimeout = 3000
-            SerialPort1.BaudRate = 9600
-            SerialPort1.Open()
-            System.Threading.Thread.Sleep(10)
-            ' The handshake is 48 "ANS" + Chr(20) frames spaced about 15 ms apart, roughly 0.7 s
-            ' in all. This gives the device time to answer before the buffer is checked.
-            For n = 0 To 15
-                SerialPort1.Write("ANS" & Chr(20))
-                System.Threading.Thread.Sleep(15)
-                SerialPort1.Write("ANS" & Chr(20))
-                System.Threading.Thread.Sleep(15)
-                SerialPort1.Write("ANS" & Chr(20))
-                System.Threading.Thread.Sleep(15)
-            Next
-            Dim i As Integer = 0
             Try
+                SerialPort1.PortName = COMPORT.Text
+                SerialPort1.ReadTimeout = 3000
+                SerialPort1.BaudRate = 9600
+                SerialPort1.Open()
+                System.Threading.Thread.Sleep(10)
+                ' The handshake is 48 "ANS" + Chr(20) frames spaced about 15 ms apart, roughly 0.7 s
+                ' in all. This gives the device time to answer before the buffer is checked.
+                For n = 0 To 15
+                    SerialPort1.Write("ANS" & Chr(20))
+                    System.Threading.Thread.Sleep(15)
+                    SerialPort1.Write("ANS" & Chr(20))
+                    System.Threading.Thread.Sleep(15)
+                    SerialPort1.Write("ANS" & Chr(20))
+                    System.Threading.Thread.Sleep(15)
+                Next
+                Dim i As Integer = 0
                 ' After this empty loop, i is BytesToRead + 1, or 1 when nothing arrived. So "i >
                 ' 3" means at least 3 reply bytes came back. For example, 2 bytes give i = 3,
                 ' which counts as no connection.
@@ -251,6 +251,9 @@ Partial Public Class Form1
             Catch ex As TimeoutException
                 MsgBox("Cihaz İle Baglantı Yok" & vbCrLf & vbCrLf & "TEKNIK DESTEK ICIN:" & vbCrLf & " 0000 000 00 00", , "TIME OUT")
                 SerialPort1.Close()
+            Catch ex As Exception
+                ' The port could not be opened, or failed while sending.
+                MsgBox("Cihaz İle Baglantı Yok" & vbCrLf & vbCrLf & "TEKNIK DESTEK ICIN:" & vbCrLf & " 0000 000 00 00", , "BAGLANTI HATA")
             End Try
             SerialPort1.Close()
         End If

@@ -543,29 +543,28 @@ Partial Public Class Form1
             YUKLENIYOR.Visible = True
             YUKLENIYOR.Text = ("YUKLENİYOR")
 
-            SerialPort1.PortName = COMPORT.Text
-            SerialPort1.ReadTimeout = 3000
-            SerialPort1.BaudRate = 9600
-            SerialPort1.Open()
-
-            System.Threading.Thread.Sleep(10)
-
-            ' Writes the probe 48 times, three per pass over 16 passes, with 15 ms after each, so
-            ' the device has about 720 ms to start answering before the buffer is counted.
-            For SER = 0 To 15
-
-                SerialPort1.Write("ANS" & vbLf)
-                System.Threading.Thread.Sleep(15)
-                SerialPort1.Write("ANS" & vbLf)
-                System.Threading.Thread.Sleep(15)
-                SerialPort1.Write("ANS" & vbLf)
-                System.Threading.Thread.Sleep(15)
-
-            Next
-
-            STATE = 0
-
             Try
+                SerialPort1.PortName = COMPORT.Text
+                SerialPort1.ReadTimeout = 3000
+                SerialPort1.BaudRate = 9600
+                SerialPort1.Open()
+
+                System.Threading.Thread.Sleep(10)
+
+                ' Writes the probe 48 times, three per pass over 16 passes, with 15 ms after each, so
+                ' the device has about 720 ms to start answering before the buffer is counted.
+                For SER = 0 To 15
+
+                    SerialPort1.Write("ANS" & vbLf)
+                    System.Threading.Thread.Sleep(15)
+                    SerialPort1.Write("ANS" & vbLf)
+                    System.Threading.Thread.Sleep(15)
+                    SerialPort1.Write("ANS" & vbLf)
+                    System.Threading.Thread.Sleep(15)
+
+                Next
+
+                STATE = 0
 
 
                 ' After this empty loop STATE is one more than BytesToRead, or 1 when nothing
@@ -623,6 +622,11 @@ Partial Public Class Form1
 
 
                 SerialPort1.Close()
+            Catch ex As Exception
+                ' The port could not be opened, or failed during the upload.
+                YUKLENIYOR.Visible = False
+                MsgBox("Cihaz İle Baglantı Yok" & vbNewLine & vbNewLine & "TEKNIK DESTEK ICIN:" & vbNewLine & " 0000 555 00 00", , "BAGLANTI HATA")
+                GONDER_BUTON.BackColor = Color.Green
             End Try
 
             SerialPort1.Close()

@@ -25,27 +25,27 @@ Partial Public Class Form1
         Button2.BackColor = Color.OrangeRed
         YUKLENIYOR.Visible = True
         YUKLENIYOR.Text = "OKUNUYOR"
-        SerialPort1.PortName = COMPORT.Text
-        ' Each ReadByte below waits up to 3 seconds. A longer gap raises TimeoutException, which
-        ' the Catch handles.
-        SerialPort1.ReadTimeout = 3000
-        SerialPort1.BaudRate = 9600
-        SerialPort1.Open()
-        Threading.Thread.Sleep(10)
-        Dim i As Integer
-        ' 16 rounds of three writes send 48 ANS frames about 10 ms apart.
-        For i = 0 To 15
-            SerialPort1.Write("ANS" & Chr(15))
-            Threading.Thread.Sleep(10)
-            SerialPort1.Write("ANS" & Chr(15))
-            Threading.Thread.Sleep(10)
-            SerialPort1.Write("ANS" & Chr(15))
-            Threading.Thread.Sleep(10)
-
-        Next
-        Dim okunanByte As Integer
-        okunanByte = 0
         Try
+            SerialPort1.PortName = COMPORT.Text
+            ' Each ReadByte below waits up to 3 seconds. A longer gap raises TimeoutException, which
+            ' the Catch handles.
+            SerialPort1.ReadTimeout = 3000
+            SerialPort1.BaudRate = 9600
+            SerialPort1.Open()
+            Threading.Thread.Sleep(10)
+            Dim i As Integer
+            ' 16 rounds of three writes send 48 ANS frames about 10 ms apart.
+            For i = 0 To 15
+                SerialPort1.Write("ANS" & Chr(15))
+                Threading.Thread.Sleep(10)
+                SerialPort1.Write("ANS" & Chr(15))
+                Threading.Thread.Sleep(10)
+                SerialPort1.Write("ANS" & Chr(15))
+                Threading.Thread.Sleep(10)
+
+            Next
+            Dim okunanByte As Integer
+            okunanByte = 0
             ' The empty loop only counts. VB leaves the counter one past BytesToRead, so 0 bytes
             ' gives 1 and 3 bytes gives 4. The test below therefore needs at least 3 reply bytes
             ' waiting.
@@ -175,6 +175,11 @@ Partial Public Class Form1
             Button2.BackColor = Color.Green
             YUKLENIYOR.Visible = False
             SerialPort1.Close()
+        Catch ex As Exception
+            ' The port could not be opened, or failed during the read.
+            YUKLENIYOR.Visible = False
+            MsgBox("Cihaz İle Baglantı Yok" & vbCrLf & vbCrLf & "TEKNIK DESTEK ICIN:" & vbCrLf & " 0212 555 01 00", MsgBoxStyle.OkOnly, "BAGLANTI HATA")
+            Button2.BackColor = Color.Green
         End Try
 
         ' This Close also runs after each branch has already closed the port. Closing a closed

@@ -58,6 +58,22 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
+    Public Sub Port_that_cannot_be_opened_says_no_connection_on_upload_read_and_play()
+        Using form = Shown()
+            Try
+                ChoosePort(form, "/nonexistent")
+                Assert.Equal("BAGLANTI HATA", ClickThroughMessage(form.GONDER_BUTON))
+                Assert.Equal("BAGLANTI HATA", ClickThroughMessage(form.Button2))
+                Assert.Equal("BAGLANTI HATA", ClickThroughMessage(form.But1))
+                Assert.Equal({"Green", "Green"}, {form.GONDER_BUTON.BackColor.Name, form.Button2.BackColor.Name})
+                Assert.False(form.YUKLENIYOR.Visible)
+            Finally
+                File.Delete("/dev/ttyUSB9")
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Read_fills_the_grids_with_what_the_device_holds()
         Using form = Shown()
             Assert.Equal(" YUKLEME ", ClickThroughMessage(form.GONDER_BUTON))
