@@ -137,6 +137,7 @@ Partial Public Class Form1
                         PAZAR_MASKEDTEXTBOXTAKI_VERILERI_DEGISKENLERE_AKTAR()
                         ProgressBar1.Visible = False
                         YUKLENIYOR.Visible = False
+                        Button2.BackColor = Color.Green
                         SerialPort1.Close()
 
                         Exit Sub
