@@ -44,15 +44,15 @@ Partial Public Class Form1
         ' column.
         Y = 78
         For c As Integer = 1 To 4
-            Dim C_COMBO1 As New Label
-            C_COMBO1.Text = ("ANONS")
-            C_COMBO1.Name = ("C_ANONS" & c.ToString)
-            C_COMBO1.Location = New Point(Y, Z)
-            C_COMBO1.AutoSize = True
-            C_COMBO1.ForeColor = Color.Black
-            C_COMBO(c) = C_COMBO1
+            Dim C_ANONS1 As New Label
+            C_ANONS1.Text = ("ANONS")
+            C_ANONS1.Name = ("C_ANONS" & c.ToString)
+            C_ANONS1.Location = New Point(Y, Z)
+            C_ANONS1.AutoSize = True
+            C_ANONS1.ForeColor = Color.Black
+            C_ANONS(c) = C_ANONS1
 
-            CUMA_GROUPBOX.Controls.Add(C_COMBO1)
+            CUMA_GROUPBOX.Controls.Add(C_ANONS1)
             Y = Y + 140
         Next
 
@@ -180,14 +180,14 @@ Partial Public Class Form1
         Next
         Y = 78
         For c As Integer = 1 To 4
-            Dim CT_COMBO1 As New Label
-            CT_COMBO1.Text = ("ANONS")
-            CT_COMBO1.Name = ("CT_ANONS" & c.ToString)
-            CT_COMBO1.Location = New Point(Y, Z)
-            CT_COMBO1.AutoSize = True
-            CT_COMBO1.ForeColor = Color.Black
-            CT_COMBO(c) = CT_COMBO1
-            CMRTS_GROUPBOX.Controls.Add(CT_COMBO1)
+            Dim CT_ANONS1 As New Label
+            CT_ANONS1.Text = ("ANONS")
+            CT_ANONS1.Name = ("CT_ANONS" & c.ToString)
+            CT_ANONS1.Location = New Point(Y, Z)
+            CT_ANONS1.AutoSize = True
+            CT_ANONS1.ForeColor = Color.Black
+            CT_ANONS(c) = CT_ANONS1
+            CMRTS_GROUPBOX.Controls.Add(CT_ANONS1)
             Y = Y + 140
         Next
 
@@ -320,14 +320,14 @@ Partial Public Class Form1
         Next
         Y = 78
         For c As Integer = 1 To 4
-            Dim P_COMBO1 As New Label
-            P_COMBO1.Text = ("ANONS")
-            P_COMBO1.Name = ("P_ANONS" & c.ToString)
-            P_COMBO1.Location = New Point(Y, Z)
-            P_COMBO1.AutoSize = True
-            P_COMBO1.ForeColor = Color.Black
-            P_COMBO(c) = P_COMBO1
-            PAZAR_GROUPBOX.Controls.Add(P_COMBO1)
+            Dim P_ANONS1 As New Label
+            P_ANONS1.Text = ("ANONS")
+            P_ANONS1.Name = ("P_ANONS" & c.ToString)
+            P_ANONS1.Location = New Point(Y, Z)
+            P_ANONS1.AutoSize = True
+            P_ANONS1.ForeColor = Color.Black
+            P_ANONS(c) = P_ANONS1
+            PAZAR_GROUPBOX.Controls.Add(P_ANONS1)
             Y = Y + 140
         Next
 

@@ -121,10 +121,10 @@ Partial Public Class Form1
         H_SAAT(2).Visible = False
         H_SAAT(3).Visible = False
         H_SAAT(4).Visible = False
-        H_COMBO(1).Visible = False
-        H_COMBO(2).Visible = False
-        H_COMBO(3).Visible = False
-        H_COMBO(4).Visible = False
+        H_ANONS(1).Visible = False
+        H_ANONS(2).Visible = False
+        H_ANONS(3).Visible = False
+        H_ANONS(4).Visible = False
 
         ' The selected index doubles as the ring count, so the list item at index n must mean n
         ' rings. Index 0 or -1 shows no rows.
@@ -137,20 +137,20 @@ Partial Public Class Form1
             ' shown.
             If i > 0 Then
                 H_SAAT(1).Visible = True
-                H_COMBO(1).Visible = True
+                H_ANONS(1).Visible = True
             End If
             ' Header groups cover 8 rows each. For example, a count of 17 shows headers 1 to 3.
             If i > 8 Then
                 H_SAAT(2).Visible = True
-                H_COMBO(2).Visible = True
+                H_ANONS(2).Visible = True
             End If
             If i > 16 Then
                 H_SAAT(3).Visible = True
-                H_COMBO(3).Visible = True
+                H_ANONS(3).Visible = True
             End If
             If i > 24 Then
                 H_SAAT(4).Visible = True
-                H_COMBO(4).Visible = True
+                H_ANONS(4).Visible = True
             End If
         Next
     End Sub
@@ -232,10 +232,10 @@ Partial Public Class Form1
         C_SAAT(2).Visible = False
         C_SAAT(3).Visible = False
         C_SAAT(4).Visible = False
-        C_COMBO(1).Visible = False
-        C_COMBO(2).Visible = False
-        C_COMBO(3).Visible = False
-        C_COMBO(4).Visible = False
+        C_ANONS(1).Visible = False
+        C_ANONS(2).Visible = False
+        C_ANONS(3).Visible = False
+        C_ANONS(4).Visible = False
         ' As with the weekday rows, the selected index is used as the number of visible rows.
         For i = 1 To CUMA_ZIL_ADET.SelectedIndex
             CUMA_SAAT_MTB(i).Visible = True
@@ -244,19 +244,19 @@ Partial Public Class Form1
 
             If i > 0 Then
                 C_SAAT(1).Visible = True
-                C_COMBO(1).Visible = True
+                C_ANONS(1).Visible = True
             End If
             If i > 8 Then
                 C_SAAT(2).Visible = True
-                C_COMBO(2).Visible = True
+                C_ANONS(2).Visible = True
             End If
             If i > 16 Then
                 C_SAAT(3).Visible = True
-                C_COMBO(3).Visible = True
+                C_ANONS(3).Visible = True
             End If
             If i > 24 Then
                 C_SAAT(4).Visible = True
-                C_COMBO(4).Visible = True
+                C_ANONS(4).Visible = True
             End If
         Next
     End Sub

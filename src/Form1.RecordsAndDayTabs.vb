@@ -31,10 +31,10 @@ Partial Public Class Form1
         CT_SAAT(2).Visible = False
         CT_SAAT(3).Visible = False
         CT_SAAT(4).Visible = False
-        CT_COMBO(1).Visible = False
-        CT_COMBO(2).Visible = False
-        CT_COMBO(3).Visible = False
-        CT_COMBO(4).Visible = False
+        CT_ANONS(1).Visible = False
+        CT_ANONS(2).Visible = False
+        CT_ANONS(3).Visible = False
+        CT_ANONS(4).Visible = False
 
         ' The count combo's SelectedIndex is the number of visible rows, so index 0 shows none.
         ' For example, 10 shows rows 1 to 10 and the headers of columns 1 and 2. Each header is
@@ -47,19 +47,19 @@ Partial Public Class Form1
             ' whenever any row is shown.
             If i > 0 Then
                 CT_SAAT(1).Visible = True
-                CT_COMBO(1).Visible = True
+                CT_ANONS(1).Visible = True
             End If
             If i > 8 Then
                 CT_SAAT(2).Visible = True
-                CT_COMBO(2).Visible = True
+                CT_ANONS(2).Visible = True
             End If
             If i > 16 Then
                 CT_SAAT(3).Visible = True
-                CT_COMBO(3).Visible = True
+                CT_ANONS(3).Visible = True
             End If
             If i > 24 Then
                 CT_SAAT(4).Visible = True
-                CT_COMBO(4).Visible = True
+                CT_ANONS(4).Visible = True
             End If
         Next
     End Sub
@@ -144,29 +144,29 @@ Partial Public Class Form1
         P_SAAT(2).Visible = False
         P_SAAT(3).Visible = False
         P_SAAT(4).Visible = False
-        P_COMBO(1).Visible = False
-        P_COMBO(2).Visible = False
-        P_COMBO(3).Visible = False
-        P_COMBO(4).Visible = False
+        P_ANONS(1).Visible = False
+        P_ANONS(2).Visible = False
+        P_ANONS(3).Visible = False
+        P_ANONS(4).Visible = False
         For i = 1 To PAZAR_ZIL_ADET.SelectedIndex
             PAZAR_SAAT_MTB(i).Visible = True
             PAZAR_ANONS(i).Visible = True
             LBL_PAZAR_NAME(i).Visible = True
             If i > 0 Then
                 P_SAAT(1).Visible = True
-                P_COMBO(1).Visible = True
+                P_ANONS(1).Visible = True
             End If
             If i > 8 Then
                 P_SAAT(2).Visible = True
-                P_COMBO(2).Visible = True
+                P_ANONS(2).Visible = True
             End If
             If i > 16 Then
                 P_SAAT(3).Visible = True
-                P_COMBO(3).Visible = True
+                P_ANONS(3).Visible = True
             End If
             If i > 24 Then
                 P_SAAT(4).Visible = True
-                P_COMBO(4).Visible = True
+                P_ANONS(4).Visible = True
             End If
         Next
     End Sub
@@ -308,7 +308,7 @@ Partial Public Class Form1
             anonsLabel.Location = New Point(comboLabelX, comboLabelY)
             anonsLabel.AutoSize = True
             anonsLabel.ForeColor = Drawing.Color.Black
-            H_COMBO(sutun) = anonsLabel
+            H_ANONS(sutun) = anonsLabel
             HICI_GROUPBOX.Controls.Add(anonsLabel)
             comboLabelX = comboLabelX + 140
         Next

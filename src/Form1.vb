@@ -73,7 +73,7 @@ Partial Public Class Form1
     ''' A bound of 6 gives seven elements, indices 0 through 6.
     ''' </summary>
     Public H_SAAT(6) As System.Windows.Forms.Label
-    Public H_COMBO(6) As System.Windows.Forms.Label
+    Public H_ANONS(6) As System.Windows.Forms.Label
     Public HICI_GROUPBOX As GroupBox
 
     ''' <summary>
@@ -87,7 +87,7 @@ Partial Public Class Form1
     Public CUMA_ANONS(32) As System.Windows.Forms.ComboBox
     Public LBL_CUMA_NAME(32) As System.Windows.Forms.Label
     Public C_SAAT(6) As System.Windows.Forms.Label
-    Public C_COMBO(6) As System.Windows.Forms.Label
+    Public C_ANONS(6) As System.Windows.Forms.Label
     Public CUMA_GROUPBOX As GroupBox
 
     Public CMRTS_SAAT(32) As Integer
@@ -97,7 +97,7 @@ Partial Public Class Form1
     Public CMRTS_ANONS(32) As System.Windows.Forms.ComboBox
     Public LBL_CMRTS_NAME(32) As System.Windows.Forms.Label
     Public CT_SAAT(6) As System.Windows.Forms.Label
-    Public CT_COMBO(6) As System.Windows.Forms.Label
+    Public CT_ANONS(6) As System.Windows.Forms.Label
     Public CMRTS_GROUPBOX As GroupBox
 
     Public PAZAR_SAAT(32) As Integer
@@ -107,7 +107,7 @@ Partial Public Class Form1
     Public PAZAR_ANONS(32) As System.Windows.Forms.ComboBox
     Public LBL_PAZAR_NAME(32) As System.Windows.Forms.Label
     Public P_SAAT(6) As System.Windows.Forms.Label
-    Public P_COMBO(6) As System.Windows.Forms.Label
+    Public P_ANONS(6) As System.Windows.Forms.Label
     Public PAZAR_GROUPBOX As GroupBox
 
     Public P_TATIL As Label
