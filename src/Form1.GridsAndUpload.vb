@@ -25,7 +25,7 @@ Partial Public Class Form1
         CUMA_GROUPBOX = CUMA_GR
         Controls.Add(CUMA_GR)
 
-        Dim X = 0 : Dim Y = 33 : Dim Z = 17
+        Dim comboLabelX = 33 : Dim comboLabelY = 17
 
         ' SAAT headers at x 33, 173, 313 and 453 sit over the time boxes, which start at 30 and
         ' move 140 per column.
@@ -33,27 +33,27 @@ Partial Public Class Form1
             Dim C_SAAT1 As New Label
             C_SAAT1.Text = ("SAAT")
             C_SAAT1.Name = ("C_SAAT" & l.ToString)
-            C_SAAT1.Location = New Point(Y, Z)
+            C_SAAT1.Location = New Point(comboLabelX, comboLabelY)
             C_SAAT1.AutoSize = True
             C_SAAT1.ForeColor = Color.Black
             C_SAAT(l) = C_SAAT1
             CUMA_GROUPBOX.Controls.Add(C_SAAT1)
-            Y = Y + 140
+            comboLabelX = comboLabelX + 140
         Next
         ' ANONS headers start at 78, over the lists at textBoxX + 52, which is 82 in the first
         ' column.
-        Y = 78
+        comboLabelX = 78
         For c As Integer = 1 To 4
             Dim C_ANONS1 As New Label
             C_ANONS1.Text = ("ANONS")
             C_ANONS1.Name = ("C_ANONS" & c.ToString)
-            C_ANONS1.Location = New Point(Y, Z)
+            C_ANONS1.Location = New Point(comboLabelX, comboLabelY)
             C_ANONS1.AutoSize = True
             C_ANONS1.ForeColor = Color.Black
             C_ANONS(c) = C_ANONS1
 
             CUMA_GROUPBOX.Controls.Add(C_ANONS1)
-            Y = Y + 140
+            comboLabelX = comboLabelX + 140
         Next
 
         For p As Integer = 1 To 4
@@ -100,17 +100,17 @@ Partial Public Class Form1
                 CUMA_GROUPBOX.Controls.Add(maskedtb)
 
                 'ComboBoxlar oluştur
-                Dim ComboBox1 As New ComboBox
+                Dim combo As New ComboBox
                 ' The name starts with a space, so a lookup by name must include it.
-                ComboBox1.Name = (" CUMA_ANONS" & i.ToString)
-                ComboBox1.Location = New Point(textBoxX + 52, yPosition)
-                ComboBox1.Font = (New System.Drawing.Font("Microsoft Sans Serif", 9.75F, System.Drawing.FontStyle.Bold))
-                ComboBox1.BackColor = Color.Azure
-                ComboBox1.ForeColor = Color.Navy
-                ComboBox1.Width = 45
-                ComboBox1.Height = 22
-                CUMA_ANONS(i) = ComboBox1
-                CUMA_GROUPBOX.Controls.Add(ComboBox1)
+                combo.Name = (" CUMA_ANONS" & i.ToString)
+                combo.Location = New Point(textBoxX + 52, yPosition)
+                combo.Font = (New System.Drawing.Font("Microsoft Sans Serif", 9.75F, System.Drawing.FontStyle.Bold))
+                combo.BackColor = Color.Azure
+                combo.ForeColor = Color.Navy
+                combo.Width = 45
+                combo.Height = 22
+                CUMA_ANONS(i) = combo
+                CUMA_GROUPBOX.Controls.Add(combo)
 
                 'Y pozisyonunu arttır
                 yPosition = yPosition + spacing
@@ -165,30 +165,30 @@ Partial Public Class Form1
         CMRTS_GROUPBOX = CMRTS_GR
         Controls.Add(CMRTS_GR)
 
-        Dim X = 0 : Dim Y = 33 : Dim Z = 17
+        Dim comboLabelX = 33 : Dim comboLabelY = 17
 
         For l As Integer = 1 To 4
             Dim CT_SAAT1 As New Label
             CT_SAAT1.Text = ("SAAT")
             CT_SAAT1.Name = ("CT_SAAT" & l.ToString)
-            CT_SAAT1.Location = New Point(Y, Z)
+            CT_SAAT1.Location = New Point(comboLabelX, comboLabelY)
             CT_SAAT1.AutoSize = True
             CT_SAAT1.ForeColor = Color.Black
             CT_SAAT(l) = CT_SAAT1
             CMRTS_GROUPBOX.Controls.Add(CT_SAAT1)
-            Y = Y + 140
+            comboLabelX = comboLabelX + 140
         Next
-        Y = 78
+        comboLabelX = 78
         For c As Integer = 1 To 4
             Dim CT_ANONS1 As New Label
             CT_ANONS1.Text = ("ANONS")
             CT_ANONS1.Name = ("CT_ANONS" & c.ToString)
-            CT_ANONS1.Location = New Point(Y, Z)
+            CT_ANONS1.Location = New Point(comboLabelX, comboLabelY)
             CT_ANONS1.AutoSize = True
             CT_ANONS1.ForeColor = Color.Black
             CT_ANONS(c) = CT_ANONS1
             CMRTS_GROUPBOX.Controls.Add(CT_ANONS1)
-            Y = Y + 140
+            comboLabelX = comboLabelX + 140
         Next
 
         For p As Integer = 1 To 4
@@ -233,16 +233,16 @@ Partial Public Class Form1
                 CMRTS_GROUPBOX.Controls.Add(maskedtb)
 
                 'ComboBoxlar oluştur
-                Dim ComboBox1 As New ComboBox
-                ComboBox1.Name = (" CMRTS_ANONS" & i.ToString)
-                ComboBox1.Location = New Point(textBoxX + 52, yPosition)
-                ComboBox1.Font = (New System.Drawing.Font("Microsoft Sans Serif", 9.75F, System.Drawing.FontStyle.Bold))
-                ComboBox1.BackColor = Color.Azure
-                ComboBox1.ForeColor = Color.Navy
-                ComboBox1.Width = 45
-                ComboBox1.Height = 22
-                CMRTS_ANONS(i) = ComboBox1
-                CMRTS_GROUPBOX.Controls.Add(ComboBox1)
+                Dim combo As New ComboBox
+                combo.Name = (" CMRTS_ANONS" & i.ToString)
+                combo.Location = New Point(textBoxX + 52, yPosition)
+                combo.Font = (New System.Drawing.Font("Microsoft Sans Serif", 9.75F, System.Drawing.FontStyle.Bold))
+                combo.BackColor = Color.Azure
+                combo.ForeColor = Color.Navy
+                combo.Width = 45
+                combo.Height = 22
+                CMRTS_ANONS(i) = combo
+                CMRTS_GROUPBOX.Controls.Add(combo)
 
                 'Y pozisyonunu arttır
                 yPosition = yPosition + spacing
@@ -273,18 +273,18 @@ Partial Public Class Form1
 
         ' The banner spans x 70 to 520 and y 75 to 125, across rows 3 and 4 of all four columns;
         ' it is reached through the CT_TATIL field.
-        Dim tatel As New Label
-        tatel.Name = ("CT_TATIL")
-        tatel.Text = ("CUMARTESI TATİL")
-        tatel.Location = New Point(70, 75)
-        tatel.Font = (New System.Drawing.Font("Microsoft Sans Serif", 30.3F, System.Drawing.FontStyle.Bold))
-        tatel.BackColor = Color.Azure
-        tatel.ForeColor = Color.Red
-        tatel.TextAlign = ContentAlignment.TopCenter
-        tatel.Width = 450
-        tatel.Height = 50
-        CT_TATIL = tatel
-        CMRTS_GROUPBOX.Controls.Add(tatel)
+        Dim tatil As New Label
+        tatil.Name = ("CT_TATIL")
+        tatil.Text = ("CUMARTESI TATİL")
+        tatil.Location = New Point(70, 75)
+        tatil.Font = (New System.Drawing.Font("Microsoft Sans Serif", 30.3F, System.Drawing.FontStyle.Bold))
+        tatil.BackColor = Color.Azure
+        tatil.ForeColor = Color.Red
+        tatil.TextAlign = ContentAlignment.TopCenter
+        tatil.Width = 450
+        tatil.Height = 50
+        CT_TATIL = tatil
+        CMRTS_GROUPBOX.Controls.Add(tatil)
 
     End Sub
     ''' <summary>
@@ -305,30 +305,30 @@ Partial Public Class Form1
         PAZAR_GROUPBOX = PAZAR_GR
         Controls.Add(PAZAR_GR)
 
-        Dim X = 0 : Dim Y = 33 : Dim Z = 17
+        Dim comboLabelX = 33 : Dim comboLabelY = 17
 
         For l As Integer = 1 To 4
             Dim P_SAAT1 As New Label
             P_SAAT1.Text = ("SAAT")
             P_SAAT1.Name = ("P_SAAT" & l.ToString)
-            P_SAAT1.Location = New Point(Y, Z)
+            P_SAAT1.Location = New Point(comboLabelX, comboLabelY)
             P_SAAT1.AutoSize = True
             P_SAAT1.ForeColor = Color.Black
             P_SAAT(l) = P_SAAT1
             PAZAR_GROUPBOX.Controls.Add(P_SAAT1)
-            Y = Y + 140
+            comboLabelX = comboLabelX + 140
         Next
-        Y = 78
+        comboLabelX = 78
         For c As Integer = 1 To 4
             Dim P_ANONS1 As New Label
             P_ANONS1.Text = ("ANONS")
             P_ANONS1.Name = ("P_ANONS" & c.ToString)
-            P_ANONS1.Location = New Point(Y, Z)
+            P_ANONS1.Location = New Point(comboLabelX, comboLabelY)
             P_ANONS1.AutoSize = True
             P_ANONS1.ForeColor = Color.Black
             P_ANONS(c) = P_ANONS1
             PAZAR_GROUPBOX.Controls.Add(P_ANONS1)
-            Y = Y + 140
+            comboLabelX = comboLabelX + 140
         Next
 
         For p As Integer = 1 To 4
@@ -373,16 +373,16 @@ Partial Public Class Form1
                 PAZAR_GROUPBOX.Controls.Add(maskedtb)
 
                 'ComboBoxlar oluştur
-                Dim ComboBox1 As New ComboBox
-                ComboBox1.Name = (" PAZAR_ANONS" & i.ToString)
-                ComboBox1.Location = New Point(textBoxX + 52, yPosition)
-                ComboBox1.Font = (New System.Drawing.Font("Microsoft Sans Serif", 9.75F, System.Drawing.FontStyle.Bold))
-                ComboBox1.BackColor = Color.Azure
-                ComboBox1.ForeColor = Color.Navy
-                ComboBox1.Width = 45
-                ComboBox1.Height = 22
-                PAZAR_ANONS(i) = ComboBox1
-                PAZAR_GROUPBOX.Controls.Add(ComboBox1)
+                Dim combo As New ComboBox
+                combo.Name = (" PAZAR_ANONS" & i.ToString)
+                combo.Location = New Point(textBoxX + 52, yPosition)
+                combo.Font = (New System.Drawing.Font("Microsoft Sans Serif", 9.75F, System.Drawing.FontStyle.Bold))
+                combo.BackColor = Color.Azure
+                combo.ForeColor = Color.Navy
+                combo.Width = 45
+                combo.Height = 22
+                PAZAR_ANONS(i) = combo
+                PAZAR_GROUPBOX.Controls.Add(combo)
 
                 'Y pozisyonunu arttır
                 yPosition = yPosition + spacing
@@ -412,20 +412,20 @@ Partial Public Class Form1
             PAZAR_ANONS(i).SelectedIndex = 0
         Next
 
-        Dim tatel As New Label
+        Dim tatil As New Label
         ' The control name is H_TATIL while the field is P_TATIL; a lookup by name must use
         ' H_TATIL.
-        tatel.Name = ("H_TATIL")
-        tatel.Text = ("PAZAR TATİL")
-        tatel.Location = New Point(110, 75)
-        tatel.Font = (New System.Drawing.Font("Microsoft Sans Serif", 30.3F, System.Drawing.FontStyle.Bold))
-        tatel.BackColor = Color.Azure
-        tatel.ForeColor = Color.Red
-        tatel.TextAlign = ContentAlignment.TopCenter
-        tatel.Width = 350
-        tatel.Height = 50
-        P_TATIL = tatel
-        PAZAR_GROUPBOX.Controls.Add(tatel)
+        tatil.Name = ("H_TATIL")
+        tatil.Text = ("PAZAR TATİL")
+        tatil.Location = New Point(110, 75)
+        tatil.Font = (New System.Drawing.Font("Microsoft Sans Serif", 30.3F, System.Drawing.FontStyle.Bold))
+        tatil.BackColor = Color.Azure
+        tatil.ForeColor = Color.Red
+        tatil.TextAlign = ContentAlignment.TopCenter
+        tatil.Width = 350
+        tatil.Height = 50
+        P_TATIL = tatil
+        PAZAR_GROUPBOX.Controls.Add(tatil)
 
     End Sub
 
@@ -439,15 +439,15 @@ Partial Public Class Form1
         Dim SECILI As String = COMPORT.Text
         COMPORT.Items.Clear()
 
-        Dim LENGT As String
+        Dim PORT_ADI As String
         Dim SAYI As Integer = 0
         COMPORT.Text = ("")
 
         Try
 
-            For Each LENGT In SerialPort.GetPortNames()
+            For Each PORT_ADI In SerialPort.GetPortNames()
                 SAYI = SAYI + 1
-                COMPORT.Items.Add(LENGT)
+                COMPORT.Items.Add(PORT_ADI)
             Next
         Catch ex As Exception
         End Try
