@@ -60,7 +60,6 @@ Partial Public Class Form1
         ' Load runs after the designer setup, so this overrides any ReadOnly value set in the
         ' designer.
         TextB34.ReadOnly = True
-        Dim RENK As Color
     End Sub
 
 

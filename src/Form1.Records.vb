@@ -188,10 +188,10 @@ Partial Public Class Form1
             ' at least 5 characters long, or Chars throws.
             For k = 0 To 4
                 If k = 0 Or k = 1 Then
-                    TextBox1.Text += HICI_SAAT_MTB(i).Text.Chars(Int(k))
+                    TextBox1.Text += HICI_SAAT_MTB(i).Text.Chars(k)
                 End If
                 If k = 3 Or k = 4 Then
-                    TextBox2.Text += HICI_SAAT_MTB(i).Text.Chars(Int(k))
+                    TextBox2.Text += HICI_SAAT_MTB(i).Text.Chars(k)
                 End If
             Next
             HICI_SAAT(i) = TextBox1.Text
@@ -286,10 +286,10 @@ Partial Public Class Form1
             TextBox1.Text = "" : TextBox2.Text = ""
             For k = 0 To 4
                 If k = 0 Or k = 1 Then
-                    TextBox1.Text += CUMA_SAAT_MTB(i).Text.Chars(Int(k))
+                    TextBox1.Text += CUMA_SAAT_MTB(i).Text.Chars(k)
                 End If
                 If k = 3 Or k = 4 Then
-                    TextBox2.Text += CUMA_SAAT_MTB(i).Text.Chars(Int(k))
+                    TextBox2.Text += CUMA_SAAT_MTB(i).Text.Chars(k)
                 End If
             Next
             CUMA_SAAT(i) = TextBox1.Text

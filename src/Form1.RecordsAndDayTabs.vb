@@ -94,8 +94,8 @@ Partial Public Class Form1
             TextBox1.Text = ""
             TextBox2.Text = ""
             For Q = 0 To 4
-                If Q = 0 Or Q = 1 Then TextBox1.Text += CMRTS_SAAT_MTB(i).Text.Chars(Int(Q))
-                If Q = 3 Or Q = 4 Then TextBox2.Text += CMRTS_SAAT_MTB(i).Text.Chars(Int(Q))
+                If Q = 0 Or Q = 1 Then TextBox1.Text += CMRTS_SAAT_MTB(i).Text.Chars(Q)
+                If Q = 3 Or Q = 4 Then TextBox2.Text += CMRTS_SAAT_MTB(i).Text.Chars(Q)
             Next
             ' The digit strings are turned into Integers here, so an empty or non-numeric part
             ' throws.
@@ -190,8 +190,8 @@ Partial Public Class Form1
             TextBox1.Text = ""
             TextBox2.Text = ""
             For Q = 0 To 4
-                If Q = 0 Or Q = 1 Then TextBox1.Text += PAZAR_SAAT_MTB(i).Text.Chars(Int(Q))
-                If Q = 3 Or Q = 4 Then TextBox2.Text += PAZAR_SAAT_MTB(i).Text.Chars(Int(Q))
+                If Q = 0 Or Q = 1 Then TextBox1.Text += PAZAR_SAAT_MTB(i).Text.Chars(Q)
+                If Q = 3 Or Q = 4 Then TextBox2.Text += PAZAR_SAAT_MTB(i).Text.Chars(Q)
             Next
             PAZAR_SAAT(i) = TextBox1.Text
             PAZAR_DAK(i) = TextBox2.Text
